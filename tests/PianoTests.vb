@@ -66,7 +66,10 @@ Public Class PianoTests
         Using piano As New Piano()
             piano.Show()
             Dim keys() As Button = KeysOf(piano)
+            'A click stops the sound before it, so each sound plays out on its pool thread before the next click.
             'A sound's device closes when the garbage collector takes its player, once the next click has replaced it.
+            Dim idle, free, ports As Integer
+            Threading.ThreadPool.GetAvailableThreads(idle, ports)
             For n = 0 To clicks.Length
                 keys(clicks(Math.Min(n, clicks.Length - 1))).PerformClick()
                 Dim t As Date = Date.Now
@@ -74,7 +77,8 @@ Public Class PianoTests
                     GC.Collect()
                     GC.WaitForPendingFinalizers()
                     sizes = IO.Directory.GetFiles(dir).OrderBy(Function(f) f).Select(Function(f) New IO.FileInfo(f).Length).ToArray()
-                Loop Until sizes.Length > n AndAlso (n = 0 OrElse sizes(n - 1) = expected(n - 1)) OrElse Date.Now - t > TimeSpan.FromSeconds(5)
+                    Threading.ThreadPool.GetAvailableThreads(free, ports)
+                Loop Until sizes.Length > n AndAlso free = idle AndAlso (n = 0 OrElse sizes(n - 1) = expected(n - 1)) OrElse Date.Now - t > TimeSpan.FromSeconds(5)
             Next
             Assert.Equal(expected, sizes.Take(clicks.Length))
         End Using
